@@ -1,0 +1,4 @@
+Partial Class frmSearchDB
+    Inherits System.Windows.Forms.Form
+
+End Class

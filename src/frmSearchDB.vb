@@ -1,0 +1,4 @@
+Partial Public Class frmSearchDB
+    Inherits System.Windows.Forms.Form
+
+End Class
