@@ -29,9 +29,9 @@ Partial Class frmSearchDB
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
     Friend WithEvents Firstauthor As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents Hectant As MTGCCombobox.MTGCComboBox
+    Friend WithEvents Hectant As MTGCComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents cboSeekRefID As MTGCCombobox.MTGCComboBox
+    Friend WithEvents cboSeekRefID As MTGCComboBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents PublicationdateFrom As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
@@ -40,11 +40,11 @@ Partial Class frmSearchDB
     Friend WithEvents Publicationtitle As System.Windows.Forms.TextBox
     Friend WithEvents Firsteditor As System.Windows.Forms.TextBox
     Friend WithEvents Publicationplace As System.Windows.Forms.TextBox
-    Friend WithEvents Geospatialformat As MTGCCombobox.MTGCComboBox
+    Friend WithEvents Geospatialformat As MTGCComboBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents Originator As MTGCCombobox.MTGCComboBox
+    Friend WithEvents Originator As MTGCComboBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents Seriesname As MTGCCombobox.MTGCComboBox
+    Friend WithEvents Seriesname As MTGCComboBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents cmdClear As System.Windows.Forms.Button
     Friend WithEvents cmdSearch As System.Windows.Forms.Button
@@ -59,29 +59,29 @@ Partial Class frmSearchDB
     Friend WithEvents chSubUnitMod As System.Windows.Forms.ColumnHeader
     Friend WithEvents chMapUnitName As System.Windows.Forms.ColumnHeader
     Friend WithEvents Label9 As System.Windows.Forms.Label
-    Friend WithEvents StratAgeRelation As MTGCCombobox.MTGCComboBox
+    Friend WithEvents StratAgeRelation As MTGCComboBox
     Friend WithEvents Label15 As System.Windows.Forms.Label
-    Friend WithEvents QueriedMaxStrat As MTGCCombobox.MTGCComboBox
+    Friend WithEvents QueriedMaxStrat As MTGCComboBox
     Friend WithEvents Label14 As System.Windows.Forms.Label
-    Friend WithEvents QueriedMinStrat As MTGCCombobox.MTGCComboBox
+    Friend WithEvents QueriedMinStrat As MTGCComboBox
     Friend WithEvents Label13 As System.Windows.Forms.Label
-    Friend WithEvents MaximumStratAge As MTGCCombobox.MTGCComboBox
+    Friend WithEvents MaximumStratAge As MTGCComboBox
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Label11 As System.Windows.Forms.Label
-    Friend WithEvents MinimumStratAge As MTGCCombobox.MTGCComboBox
+    Friend WithEvents MinimumStratAge As MTGCComboBox
     Friend WithEvents Label10 As System.Windows.Forms.Label
-    Friend WithEvents RemMagnetPolarity As MTGCCombobox.MTGCComboBox
+    Friend WithEvents RemMagnetPolarity As MTGCComboBox
     Friend WithEvents Label16 As System.Windows.Forms.Label
-    Friend WithEvents RadiometricAgeType As MTGCCombobox.MTGCComboBox
+    Friend WithEvents RadiometricAgeType As MTGCComboBox
     Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents RadioAgePrefix As MTGCCombobox.MTGCComboBox
+    Friend WithEvents RadioAgePrefix As MTGCComboBox
     Friend WithEvents Label18 As System.Windows.Forms.Label
-    Friend WithEvents AgeCertainty As MTGCCombobox.MTGCComboBox
+    Friend WithEvents AgeCertainty As MTGCComboBox
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents Label20 As System.Windows.Forms.Label
-    Friend WithEvents Paleogeomorphology As MTGCCombobox.MTGCComboBox
+    Friend WithEvents Paleogeomorphology As MTGCComboBox
     Friend WithEvents Label21 As System.Windows.Forms.Label
-    Friend WithEvents GeneticOrigin As MTGCCombobox.MTGCComboBox
+    Friend WithEvents GeneticOrigin As MTGCComboBox
     Friend WithEvents Label22 As System.Windows.Forms.Label
     Friend WithEvents Paleontology As System.Windows.Forms.CheckBox
     Friend WithEvents Petrography As System.Windows.Forms.CheckBox
@@ -97,29 +97,29 @@ Partial Class frmSearchDB
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
-    Friend WithEvents MtgcComboBox1 As MTGCCombobox.MTGCComboBox
+    Friend WithEvents MtgcComboBox1 As MTGCComboBox
     Friend WithEvents Label27 As System.Windows.Forms.Label
-    Friend WithEvents MtgcComboBox2 As MTGCCombobox.MTGCComboBox
+    Friend WithEvents MtgcComboBox2 As MTGCComboBox
     Friend WithEvents Label28 As System.Windows.Forms.Label
     Friend WithEvents Label29 As System.Windows.Forms.Label
-    Friend WithEvents MtgcComboBox3 As MTGCCombobox.MTGCComboBox
+    Friend WithEvents MtgcComboBox3 As MTGCComboBox
     Friend WithEvents Label30 As System.Windows.Forms.Label
-    Friend WithEvents MtgcComboBox4 As MTGCCombobox.MTGCComboBox
+    Friend WithEvents MtgcComboBox4 As MTGCComboBox
     Friend WithEvents Label31 As System.Windows.Forms.Label
-    Friend WithEvents MtgcComboBox5 As MTGCCombobox.MTGCComboBox
+    Friend WithEvents MtgcComboBox5 As MTGCComboBox
     Friend WithEvents Label32 As System.Windows.Forms.Label
-    Friend WithEvents MtgcComboBox6 As MTGCCombobox.MTGCComboBox
+    Friend WithEvents MtgcComboBox6 As MTGCComboBox
     Friend WithEvents Label33 As System.Windows.Forms.Label
-    Friend WithEvents MtgcComboBox7 As MTGCCombobox.MTGCComboBox
+    Friend WithEvents MtgcComboBox7 As MTGCComboBox
     Friend WithEvents Label34 As System.Windows.Forms.Label
-    Friend WithEvents MtgcComboBox8 As MTGCCombobox.MTGCComboBox
+    Friend WithEvents MtgcComboBox8 As MTGCComboBox
     Friend WithEvents Label35 As System.Windows.Forms.Label
-    Friend WithEvents MtgcComboBox9 As MTGCCombobox.MTGCComboBox
+    Friend WithEvents MtgcComboBox9 As MTGCComboBox
     Friend WithEvents Label36 As System.Windows.Forms.Label
-    Friend WithEvents MtgcComboBox10 As MTGCCombobox.MTGCComboBox
+    Friend WithEvents MtgcComboBox10 As MTGCComboBox
     Friend WithEvents Label37 As System.Windows.Forms.Label
     Friend WithEvents Label38 As System.Windows.Forms.Label
-    Friend WithEvents MtgcComboBox11 As MTGCCombobox.MTGCComboBox
+    Friend WithEvents MtgcComboBox11 As MTGCComboBox
     Friend WithEvents Label39 As System.Windows.Forms.Label
     Friend WithEvents Label41 As System.Windows.Forms.Label
     Friend WithEvents TypicalThickness As System.Windows.Forms.TextBox
@@ -132,44 +132,44 @@ Partial Class frmSearchDB
     Friend WithEvents Terrane As System.Windows.Forms.TextBox
     Friend WithEvents Label46 As System.Windows.Forms.Label
     Friend WithEvents Member As System.Windows.Forms.TextBox
-    Friend WithEvents WeatheredColorKey As MTGCCombobox.MTGCComboBox
+    Friend WithEvents WeatheredColorKey As MTGCComboBox
     Friend WithEvents Label51 As System.Windows.Forms.Label
-    Friend WithEvents FreshColorKeyword As MTGCCombobox.MTGCComboBox
+    Friend WithEvents FreshColorKeyword As MTGCComboBox
     Friend WithEvents Label50 As System.Windows.Forms.Label
     Friend WithEvents Label47 As System.Windows.Forms.Label
     Friend WithEvents FreshColorModifier As System.Windows.Forms.TextBox
     Friend WithEvents Label48 As System.Windows.Forms.Label
     Friend WithEvents Label49 As System.Windows.Forms.Label
     Friend WithEvents WeatheredColorModifier As System.Windows.Forms.TextBox
-    Friend WithEvents OutcropType As MTGCCombobox.MTGCComboBox
+    Friend WithEvents OutcropType As MTGCComboBox
     Friend WithEvents Label54 As System.Windows.Forms.Label
-    Friend WithEvents Layering As MTGCCombobox.MTGCComboBox
+    Friend WithEvents Layering As MTGCComboBox
     Friend WithEvents Label53 As System.Windows.Forms.Label
     Friend WithEvents Label52 As System.Windows.Forms.Label
     Friend WithEvents Label56 As System.Windows.Forms.Label
     Friend WithEvents LayeringModifier As System.Windows.Forms.TextBox
-    Friend WithEvents OutcropSizeandShape As MTGCCombobox.MTGCComboBox
+    Friend WithEvents OutcropSizeandShape As MTGCComboBox
     Friend WithEvents Label55 As System.Windows.Forms.Label
     Friend WithEvents Label59 As System.Windows.Forms.Label
     Friend WithEvents DeformationModifier As System.Windows.Forms.TextBox
-    Friend WithEvents DeformationBreakage As MTGCCombobox.MTGCComboBox
+    Friend WithEvents DeformationBreakage As MTGCComboBox
     Friend WithEvents Label58 As System.Windows.Forms.Label
     Friend WithEvents Label57 As System.Windows.Forms.Label
     Friend WithEvents OutcropModifier As System.Windows.Forms.TextBox
     Friend WithEvents Label60 As System.Windows.Forms.Label
     Friend WithEvents GeneralStructureModifier As System.Windows.Forms.TextBox
-    Friend WithEvents GeneralStructureTerms As MTGCCombobox.MTGCComboBox
+    Friend WithEvents GeneralStructureTerms As MTGCComboBox
     Friend WithEvents Label61 As System.Windows.Forms.Label
     Friend WithEvents cmdClear2 As System.Windows.Forms.Button
     Friend WithEvents cmdSearch2 As System.Windows.Forms.Button
-    Friend WithEvents GeneralTextureTerms As MTGCCombobox.MTGCComboBox
+    Friend WithEvents GeneralTextureTerms As MTGCComboBox
     Friend WithEvents Label66 As System.Windows.Forms.Label
-    Friend WithEvents VoidsSizeandShape As MTGCCombobox.MTGCComboBox
+    Friend WithEvents VoidsSizeandShape As MTGCComboBox
     Friend WithEvents Label65 As System.Windows.Forms.Label
-    Friend WithEvents CrystalGrainsSizeShape As MTGCCombobox.MTGCComboBox
+    Friend WithEvents CrystalGrainsSizeShape As MTGCComboBox
     Friend WithEvents Label64 As System.Windows.Forms.Label
     Friend WithEvents Label62 As System.Windows.Forms.Label
-    Friend WithEvents PostDepositionProcessAmount As MTGCCombobox.MTGCComboBox
+    Friend WithEvents PostDepositionProcessAmount As MTGCComboBox
     Friend WithEvents Label63 As System.Windows.Forms.Label
     Friend WithEvents Label70 As System.Windows.Forms.Label
     Friend WithEvents GeneralTextureTermsModifier As System.Windows.Forms.TextBox
@@ -188,13 +188,13 @@ Partial Class frmSearchDB
     Friend WithEvents BackgroundFillingCompModifier As System.Windows.Forms.TextBox
     Friend WithEvents Label75 As System.Windows.Forms.Label
     Friend WithEvents PiecesCrystalsClastsModifier As System.Windows.Forms.TextBox
-    Friend WithEvents GeneralCompositionTerms As MTGCCombobox.MTGCComboBox
+    Friend WithEvents GeneralCompositionTerms As MTGCComboBox
     Friend WithEvents Label76 As System.Windows.Forms.Label
-    Friend WithEvents PostDepositionProcessComposition As MTGCCombobox.MTGCComboBox
+    Friend WithEvents PostDepositionProcessComposition As MTGCComboBox
     Friend WithEvents Label77 As System.Windows.Forms.Label
-    Friend WithEvents OpenSpaceFillingComposition As MTGCCombobox.MTGCComboBox
+    Friend WithEvents OpenSpaceFillingComposition As MTGCComboBox
     Friend WithEvents Label78 As System.Windows.Forms.Label
-    Friend WithEvents PiecesCrystalsClasts As MTGCCombobox.MTGCComboBox
+    Friend WithEvents PiecesCrystalsClasts As MTGCComboBox
     Friend WithEvents Label79 As System.Windows.Forms.Label
     Friend WithEvents cmdClear3 As System.Windows.Forms.Button
     Friend WithEvents cmdSearch3 As System.Windows.Forms.Button
