@@ -101,10 +101,10 @@ Partial Public Class frmSearchDB
             objDataDisplay.MdiParent = Me.ParentForm
 
 
-            ' Only the first subunit row is copied. With no subunits, these four properties are
+            objDataDisplay.MapUnitFK = MapunitPK
+            ' Only the first subunit row is copied. With no subunits, these three properties are
             ' not assigned at all.
             For Each row In ds.Tables("MapSubUnit").Rows
-                objDataDisplay.MapUnitFK = MapunitPK
                 ' A null MapSubunitModifier or MapSubunitName makes CStr throw, so the Catch shows
                 ' the message and the form is never shown.
                 objDataDisplay.MapSubUnitModifier = _

@@ -33,6 +33,16 @@ Public Class frmGeoInfo
         '
         Me.QryRefGeoInfoTableAdapter.Fill(Me.GeoInfoDataSet1.qryRefGeoInfo)
 
+        ' Mono drops the formattingEnabled flag the designer passes to each Binding, so an empty
+        ' date can't be shown, and it validates every box on Close, where an empty number can't be
+        ' written back. The form only shows records, so nothing is written back to the dataset.
+        For Each objControl As Control In Me.Controls
+            For Each objBinding As Binding In objControl.DataBindings
+                objBinding.FormattingEnabled = True
+                objBinding.DataSourceUpdateMode = DataSourceUpdateMode.Never
+            Next
+        Next
+
         Dim Line1 As New Label
         Dim Line2 As New Label
         Dim Line3 As New Label
@@ -242,7 +252,8 @@ Public Class frmGeoInfo
     ''' <summary>
     ''' The units are reloaded from the code shown in Reference_ID_codeTextBox. Only these four
     ''' navigator buttons call PopulateMapUnits; typing in the position box or jumping with Quick
-    ''' Find does not.
+    ''' Find does not. These handlers run before the navigator's own move, so PopulateMapUnits is
+    ''' posted to run once the move has shown the new record.
     ''' </summary>
     Private Sub BindingNavigatorMoveNextItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorMoveNextItem.Click
         With cboMapUnits
@@ -252,7 +263,7 @@ Public Class frmGeoInfo
             ' again inside PopulateMapUnits.
             .Text = ""
             'Populate the Map Units Combo; resultset varies with the ReferenceID selected on the form 
-            PopulateMapUnits()
+            BeginInvoke(New MethodInvoker(AddressOf PopulateMapUnits))
         End With
     End Sub
 
@@ -262,7 +273,7 @@ Public Class frmGeoInfo
             .Items.Clear()
             .Text = ""
             'Populate the Map Units Combo; resultset varies with the ReferenceID selected on the form 
-            PopulateMapUnits()
+            BeginInvoke(New MethodInvoker(AddressOf PopulateMapUnits))
         End With
     End Sub
 
@@ -272,7 +283,7 @@ Public Class frmGeoInfo
             .Items.Clear()
             .Text = ""
             'Populate the Map Units Combo; resultset varies with the ReferenceID selected on the form 
-            PopulateMapUnits()
+            BeginInvoke(New MethodInvoker(AddressOf PopulateMapUnits))
         End With
 
     End Sub
@@ -283,7 +294,7 @@ Public Class frmGeoInfo
             .Items.Clear()
             .Text = ""
             'Populate the Map Units Combo; resultset varies with the ReferenceID selected on the form 
-            PopulateMapUnits()
+            BeginInvoke(New MethodInvoker(AddressOf PopulateMapUnits))
         End With
     End Sub
 
@@ -339,13 +350,13 @@ Public Class frmGeoInfo
             ' Use the first row in the dataset table "MapSubUnit"
             '
             Dim oRowMapSubUnit As DataRow
+            dataDisplayForm.MapUnitFK = cboMapUnits.SelectedItem.Col4
             ' Only the first sub unit is used. With no rows the sub unit properties are left unset
             ' and the display form still opens.
             For Each oRowMapSubUnit In dstMapUnit.Tables("MapSubUnit").Rows
 
                 ' Set properties on the display form in preparation for showing the form
                 '
-                dataDisplayForm.MapUnitFK = cboMapUnits.SelectedItem.Col4
                 dataDisplayForm.MapSubUnitModifier = oRowMapSubUnit("MapSubunitModifier")
                 dataDisplayForm.MapSubUnitName = oRowMapSubUnit("MapSubunitName")
                 dataDisplayForm.MapSubUnitPK = oRowMapSubUnit("MapSubUnitPK")

@@ -158,7 +158,8 @@ Public Class MTGCComboBox
     End Property
 
     ''' <summary>
-    ''' Draws a drop-down row as its columns side by side; a column of width 0 is hidden.
+    ''' Draws a drop-down row as its columns side by side; a column of width 0 is hidden. The box
+    ''' itself shows the first column only.
     ''' </summary>
     Protected Overrides Sub OnDrawItem(ByVal e As DrawItemEventArgs)
         e.DrawBackground()
@@ -166,6 +167,7 @@ Public Class MTGCComboBox
             Dim item As MTGCComboBoxItem = DirectCast(Items(e.Index), MTGCComboBoxItem)
             Dim left As Integer = e.Bounds.Left
             Dim widths() As String = ColumnWidth.Split(";"c)
+            If (e.State And DrawItemState.ComboBoxEdit) <> 0 Then widths = {CStr(e.Bounds.Width)}
             For i As Integer = 0 To widths.Length - 1
                 Dim width As Integer = CInt(Val(widths(i)))
                 If width > 0 Then
