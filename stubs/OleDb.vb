@@ -11,8 +11,6 @@ Imports Mono.Data.Sqlite
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
-        Implements IDisposable
-
         Friend ReadOnly Connection As SqliteConnection
 
         Shared Sub New()
@@ -34,7 +32,7 @@ Namespace Global.System.Data.OleDb
             Connection.Close()
         End Sub
 
-        Public Sub Dispose() Implements IDisposable.Dispose
+        Public Sub Dispose()
             Connection.Dispose()
         End Sub
     End Class
@@ -48,34 +46,29 @@ Namespace Global.System.Data.OleDb
         Public Sub New(ByVal commandText As String, ByVal connection As OleDbConnection)
             m_Text = commandText
             m_Command = New SqliteCommand(connection.Connection)
+            Parameters = New OleDbParameterCollection(m_Command)
         End Sub
 
         ''' <summary>
         ''' Parameters are added without their names, so they bind to the ? markers in order.
         ''' </summary>
         Public ReadOnly Property Parameters As OleDbParameterCollection
-            Get
-                Return New OleDbParameterCollection(m_Command)
-            End Get
-        End Property
 
         Public Function ExecuteReader() As OleDbDataReader
-            Return New OleDbDataReader(SqliteCommand.ExecuteReader())
+            Return New OleDbDataReader(ToSqliteCommand().ExecuteReader())
         End Function
 
         ''' <summary>
         ''' The SQLite command with the Jet text turned into SQLite's.
         ''' </summary>
-        Friend ReadOnly Property SqliteCommand As SqliteCommand
-            Get
-                If CommandType = CommandType.StoredProcedure Then
-                    m_Command.CommandText = "SELECT * FROM [" & m_Text & "]"
-                Else
-                    m_Command.CommandText = Regex.Replace(m_Text, "\bDISTINCTROW\b", "DISTINCT", RegexOptions.IgnoreCase)
-                End If
-                Return m_Command
-            End Get
-        End Property
+        Friend Function ToSqliteCommand() As SqliteCommand
+            If CommandType = CommandType.StoredProcedure Then
+                m_Command.CommandText = "SELECT * FROM [" & m_Text & "]"
+            Else
+                m_Command.CommandText = Regex.Replace(m_Text, "\bDISTINCTROW\b", "DISTINCT", RegexOptions.IgnoreCase)
+            End If
+            Return m_Command
+        End Function
     End Class
 
     Public Class OleDbParameterCollection
@@ -122,11 +115,11 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Function Fill(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
-            Return New SqliteDataAdapter(m_Command.SqliteCommand).Fill(dataSet, srcTable)
+            Return New SqliteDataAdapter(m_Command.ToSqliteCommand()).Fill(dataSet, srcTable)
         End Function
 
         Public Function Fill(ByVal dataTable As DataTable) As Integer
-            Return New SqliteDataAdapter(m_Command.SqliteCommand).Fill(dataTable)
+            Return New SqliteDataAdapter(m_Command.ToSqliteCommand()).Fill(dataTable)
         End Function
     End Class
 

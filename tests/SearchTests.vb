@@ -152,6 +152,8 @@ Public Class SearchTests
             Assert.Equal(6, Search(form, form.cmdSearch).Length)
             Choose(form.Originator, "University")
             Assert.Equal({"JONEBB"}, Search(form, form.cmdSearch))
+            Choose(form.MinimumStratAge, "Holocene")
+            Assert.Empty(Search(form, form.cmdSearch2))
         End Using
     End Sub
 
