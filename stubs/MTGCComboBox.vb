@@ -4,7 +4,6 @@
 ' named in SourceDataString as the item's Col1 to Col4, and draws the drop-down rows as
 ' columns at the ColumnWidth widths. The colour, border and mouse properties are kept but
 ' change nothing in the drawing.
-Imports System.ComponentModel
 
 Public Class MTGCComboBox
     Inherits System.Windows.Forms.ComboBox
@@ -83,7 +82,6 @@ Public Class MTGCComboBox
     End Class
 
     Private m_DropDownStyle As CustomDropDownStyle
-    Private m_SourceDataTable As DataTable
 
     Public Property ArrowBoxColor As Color
     Public Property ArrowColor As Color
@@ -113,7 +111,6 @@ Public Class MTGCComboBox
     ''' <summary>
     ''' The names of the SourceDataTable columns that become Col1, Col2, ... of each item.
     ''' </summary>
-    <DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
     Public Property SourceDataString As String()
 
     ''' <summary>
@@ -136,13 +133,8 @@ Public Class MTGCComboBox
     ''' <summary>
     ''' Setting the table replaces the list with one item per row, nothing chosen.
     ''' </summary>
-    <DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
-    Public Property SourceDataTable() As DataTable
-        Get
-            Return m_SourceDataTable
-        End Get
+    Public WriteOnly Property SourceDataTable() As DataTable
         Set(ByVal value As DataTable)
-            m_SourceDataTable = value
             BeginUpdate()
             Items.Clear()
             For Each row As DataRow In value.Rows
