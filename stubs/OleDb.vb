@@ -3,7 +3,8 @@
 ' Mono.Data.Sqlite: the file named by Data Source in the connection string is a SQLite
 ' database made from src/Dorletor.sql. Jet's part is done here: a StoredProcedure command runs
 ' the saved query (a view) of that name, ? placeholders bind by position, DISTINCTROW reads as
-' DISTINCT, and the Access functions IsNumeric and CLng are registered with SQLite.
+' DISTINCT, and the Access functions IsNumeric and CLng are SQLite functions (their attributes
+' register them).
 Imports System.Data.Common
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
@@ -12,11 +13,6 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
         Friend ReadOnly Connection As SqliteConnection
-
-        Shared Sub New()
-            SqliteFunction.RegisterFunction(GetType(IsNumericFunction))
-            SqliteFunction.RegisterFunction(GetType(CLngFunction))
-        End Sub
 
         Public Sub New(ByVal connectionString As String)
             Dim settings As New DbConnectionStringBuilder()
