@@ -105,12 +105,11 @@ Partial Public Class frmSearchDB
             ' Only the first subunit row is copied. With no subunits, these three properties are
             ' not assigned at all.
             For Each row In ds.Tables("MapSubUnit").Rows
-                ' A null MapSubunitModifier or MapSubunitName makes CStr throw, so the Catch shows
-                ' the message and the form is never shown.
+                ' ToString turns a null MapSubunitModifier or MapSubunitName into an empty string.
                 objDataDisplay.MapSubUnitModifier = _
-                            CStr(row("MapSubunitModifier"))
+                            row("MapSubunitModifier").ToString
                 objDataDisplay.MapSubUnitName = _
-                            CStr(row("MapSubunitName"))
+                            row("MapSubunitName").ToString
                 objDataDisplay.MapSubUnitPK = _
                             CLng(row("MapSubUnitPK"))
                 Exit For
@@ -139,8 +138,8 @@ Partial Public Class frmSearchDB
 
         Catch exp As Exception
             Me.Cursor = Cursors.Default
-            ' Any failure ends here with only the message shown. That includes an empty selection,
-            ' an unmatched map unit or a null subunit field.
+            ' Any failure ends here with only the message shown. That includes an empty selection
+            ' or an unmatched map unit.
             MsgBox(exp.Message)
 
         End Try

@@ -227,6 +227,7 @@ Public Class frmGeoInfo
 
     ''' <summary>
     ''' SelectedItem is Nothing when no row is chosen, and the record position is left alone then.
+    ''' After the jump the Map Units combo lists the units of the reference now shown.
     ''' </summary>
     Private Sub cboRefID_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboRefID.SelectedIndexChanged
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -241,7 +242,8 @@ Public Class frmGeoInfo
             strReference = cboRefID.SelectedItem.Col1
             ' Find returns -1 when no row has that code.
             QryRefGeoInfoBindingSource.Position = QryRefGeoInfoBindingSource.Find("Reference ID code", strReference)
-
+            cboMapUnits.Text = ""
+            PopulateMapUnits()
         End If
     End Sub
 
@@ -250,9 +252,9 @@ Public Class frmGeoInfo
     End Sub
 
     ''' <summary>
-    ''' The units are reloaded from the code shown in Reference_ID_codeTextBox. Only these four
-    ''' navigator buttons call PopulateMapUnits; typing in the position box or jumping with Quick
-    ''' Find does not. These handlers run before the navigator's own move, so PopulateMapUnits is
+    ''' The units are reloaded from the code shown in Reference_ID_codeTextBox. These four
+    ''' navigator buttons and the Quick Find jump call PopulateMapUnits; typing in the position box
+    ''' does not. These handlers run before the navigator's own move, so PopulateMapUnits is
     ''' posted to run once the move has shown the new record.
     ''' </summary>
     Private Sub BindingNavigatorMoveNextItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorMoveNextItem.Click
@@ -357,8 +359,8 @@ Public Class frmGeoInfo
 
                 ' Set properties on the display form in preparation for showing the form
                 '
-                dataDisplayForm.MapSubUnitModifier = oRowMapSubUnit("MapSubunitModifier")
-                dataDisplayForm.MapSubUnitName = oRowMapSubUnit("MapSubunitName")
+                dataDisplayForm.MapSubUnitModifier = oRowMapSubUnit("MapSubunitModifier").ToString
+                dataDisplayForm.MapSubUnitName = oRowMapSubUnit("MapSubunitName").ToString
                 dataDisplayForm.MapSubUnitPK = oRowMapSubUnit("MapSubUnitPK")
                 Exit For
             Next

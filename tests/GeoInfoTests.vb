@@ -54,6 +54,7 @@ Public Class GeoInfoTests
             Choose(form.cboRefID, "BROWCC")
             Assert.Equal("BROWCC", form.Reference_ID_codeTextBox.Text)
             Assert.Equal("Gamma creek mapping", form.Publication_titleTextBox.Text)
+            Assert.Equal({"Ks"}, Texts(form.cboMapUnits))
         End Using
     End Sub
 
@@ -67,6 +68,11 @@ Public Class GeoInfoTests
             Assert.Equal("Qal", detail.txtMapUnitLbl.Text)
             Assert.Equal("Alluvium", detail.txtMapUnitName.Text)
             Assert.Same(main, detail.MdiParent)
+            detail.Close()
+            form.BindingNavigatorMoveLastItem.PerformClick()
+            Application.DoEvents()
+            Choose(form.cboMapUnits, "Ks")
+            Assert.Equal("Sandstone", Child(Of frmDataDisplay)(main).txtMapUnitName.Text)
         End Using
     End Sub
 

@@ -88,6 +88,9 @@ Public Class SearchTests
             Assert.Equal({"Miocene"}, Column(detail.lsvStratAge, 2))
             Assert.Equal({"flow"}, Texts(detail.cboSubUnit))
         End Using
+        Using main As Form = Start()
+            Assert.Equal("Sandstone", OpenResult(main, "brown", 0).txtMapUnitName.Text)
+        End Using
     End Sub
 
     <Fact>

@@ -7,7 +7,8 @@ INSERT INTO tblMapUnit VALUES
   (1, 'SMITJA', 'Tb', 'Basalt'), (2, 'SMITJA', 'Qal', 'Terrace gravel'), (3, 'JONEBB', 'Tc', 'Columbia River Basalt'),
   (4, 'BROWCC', 'Ks', 'Sandstone'), (5, 'SMITJA', 'Qal', 'Alluvium');
 INSERT INTO tblMapSubUnit VALUES
-  (10, 5, 'gravel', 'coarse', 'major', '2 m'), (11, 5, 'sand', 'fine', 'minor', '1 m'), (12, 3, 'flow', 'vesicular', 'major', '30 m');
+  (10, 5, 'gravel', 'coarse', 'major', '2 m'), (11, 5, 'sand', 'fine', 'minor', '1 m'), (12, 3, 'flow', 'vesicular', 'major', '30 m'),
+  (13, 4, 'sandstone', NULL, 'major', '5 m');
 INSERT INTO tblAge VALUES
   (1, 5, 'Holocene', 'Pleistocene', 'Holocene?', '', '', 'certain', '', '', '', '', '', ''),
   (2, 3, 'Miocene', 'Miocene', '', 'Oligocene?', 'and', 'probable', '~', '15', '1', 'Ar-Ar', 'normal', 'C5'),
