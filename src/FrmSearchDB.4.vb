@@ -183,6 +183,7 @@ Partial Public Class frmSearchDB
         ' This line sits outside the Try, so a failure in GetDorletorConnectionString is not
         ' caught by this handler, and it happens before the cursor changes.
         Dim strconn As String = GetDorletorConnectionString()
+        Dim conn As New OleDbConnection(strconn)
 
         Try
             'turns on the hourglass
@@ -192,10 +193,9 @@ Partial Public Class frmSearchDB
             'calls buildsearchsql to build the stmt execute command
             cmdstring = BuildSearchSQL()
 
-            ' The SQL is built before any connection exists, so an exception from BuildSearchSQL
+            ' The SQL is built before the connection opens, so an exception from BuildSearchSQL
             ' leaves nothing open.
             Dim cmd As OleDbCommand
-            Dim conn As New OleDbConnection(strconn)
             'opens the connection
             Dim reader As OleDbDataReader
             Dim TestViewItem As ListViewItem
@@ -243,9 +243,6 @@ Partial Public Class frmSearchDB
             TabControl1.SelectedTab = TabPage1
             lblRecCount.Text = CStr(rectotal) & " records"
             cboSeekRefID.Select()
-            'closes connection
-            conn.Close()
-            conn.Dispose()
             'turns off the hourglass
             Me.Cursor = Cursors.Default
 
@@ -254,6 +251,10 @@ Partial Public Class frmSearchDB
             ' hourglass on. The list keeps whatever rows were added before the failure.
             Me.Cursor = Cursors.Default
             MsgBox(exp.Message)
+        Finally
+            'closes connection
+            conn.Close()
+            conn.Dispose()
         End Try
 
     End Sub
@@ -274,6 +275,8 @@ Partial Public Class frmSearchDB
         Dim rectotal As Long
         ' As in cmdSearch2_Click, this runs outside the Try and before the wait cursor is set.
         Dim strconn As String = GetDorletorConnectionString()
+        'gets the connection string
+        Dim conn As New OleDbConnection(strconn)
 
         Try
             'turns on the hourglass
@@ -284,8 +287,6 @@ Partial Public Class frmSearchDB
             cmdstring = BuildSearchSQL()
 
             Dim cmd As OleDbCommand
-            'gets the connection string
-            Dim conn As New OleDbConnection(strconn)
             'opens the connection
             Dim reader As OleDbDataReader
             Dim TestViewItem As ListViewItem
@@ -327,14 +328,15 @@ Partial Public Class frmSearchDB
             TabControl1.SelectedTab = TabPage1
             lblRecCount.Text = CStr(rectotal) & " records"
             cboSeekRefID.Select()
-            conn.Close()
-            conn.Dispose()
             Me.Cursor = Cursors.Default
         Catch exp As Exception
             ' Restores the cursor after a failure at any point after the wait cursor was set. Rows
             ' already added stay in the list.
             Me.Cursor = Cursors.Default
             MsgBox(exp.Message)
+        Finally
+            conn.Close()
+            conn.Dispose()
         End Try
     End Sub
 

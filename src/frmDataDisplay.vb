@@ -116,6 +116,8 @@ Public Class frmDataDisplay
 
         Dim myDatatable As DataTable
 
+        ' The same connection serves every query below. It is closed in the Finally block.
+        oSQLconn = New OleDb.OleDbConnection(m_DOGAMICNX)
         ' If any step throws, the message box is shown and the lists filled so far stay on screen.
         ' Later lists stay empty.
         Try
@@ -127,9 +129,6 @@ Public Class frmDataDisplay
             'Get a list view of the the Age and Stratigraphy Tab
             sSQL = "select * from tblAge where MapUnitFK = " & Me.MapUnitFK
 
-            ' The same connection serves every query below. It is closed only at the end of the
-            ' Try block.
-            oSQLconn = New OleDb.OleDbConnection(m_DOGAMICNX)
             oSQLconn.Open()
 
             oSQLcmd = New OleDb.OleDbCommand(sSQL, oSQLconn)
@@ -160,6 +159,7 @@ Public Class frmDataDisplay
                 lsvStratAge.Items.Add(olvItem)
 
             End While
+            oSQLdr.Close()
 
             lsvThickness.Items.Clear()
             'Get the Thickness Info to a list view on the Age and Stratigraphy Tab
@@ -184,6 +184,7 @@ Public Class frmDataDisplay
                 lsvThickness.Items.Add(olvItem2)
 
             End While
+            oSQLdr4.Close()
 
             'Populate the Environment Info on the Age and Stratigraphy Tab
             lsvEnviron.Items.Clear()
@@ -208,6 +209,7 @@ Public Class frmDataDisplay
                 lsvEnviron.Items.Add(olvItem3)
 
             End While
+            oSQLdr2.Close()
 
             'Puplate the stratigraphic info on the Age and Stratigraphy Tab
 
@@ -234,6 +236,7 @@ Public Class frmDataDisplay
                 lsvStratigraphic.Items.Add(olvItem4)
 
             End While
+            oSQLdr5.Close()
 
             'Populate the Map Sub Units
             lsvMapSubUnits.Items.Clear()
@@ -259,6 +262,7 @@ Public Class frmDataDisplay
                 lsvMapSubUnits.Items.Add(olvItem5)
 
             End While
+            oSQLdr6.Close()
 
             'Get the map subunits all set Map Subunit in the Describe Map Subunits tab
             sSQL = "SELECT tblMapSubUnit.MapSubunitName, tblMapSubUnit.MapSubunitModifier, " _
@@ -323,12 +327,13 @@ Public Class frmDataDisplay
             ToolTip1.InitialDelay = 10
             ToolTip1.SetToolTip(cboSubUnit, "Select map subunit to display detail below.")
 
-            oSQLconn.Close()
-            oSQLconn.Dispose()
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             MsgBox(ex.Message)
+        Finally
+            oSQLconn.Close()
+            oSQLconn.Dispose()
         End Try
     End Sub
 
@@ -397,6 +402,7 @@ Public Class frmDataDisplay
                     lsvColors.Items.Add(olvItem2)
 
                 End While
+                oSQLdr2.Close()
 
                 'Populate the lsvSULithology listview
                 lsvSULithology.Items.Clear()
@@ -433,6 +439,7 @@ Public Class frmDataDisplay
                     lsvSULithology.Items.Add(olvItem3)
 
                 End While
+                oSQLdr3.Close()
                 'populate the lsvHSText listview
 
                 lsvHSText.Items.Clear()
@@ -464,6 +471,7 @@ Public Class frmDataDisplay
                     olvItem4.SubItems.Add(sqlDtr4.Item("GeneralTextureTermsModifier").ToString)
                     lsvHSText.Items.Add(olvItem4)
                 End While
+                sqlDtr4.Close()
 
                 'populate the lsvOutcrop listview
                 lsvOutcrop.Items.Clear()
@@ -501,17 +509,19 @@ Public Class frmDataDisplay
                     olvItem5.SubItems.Add(sqlDtr5.Item("General StructureModifier").ToString)
                     lsvOutcrop.Items.Add(olvItem5)
                 End While
+                sqlDtr5.Close()
 
 
             End If
-            ' This also runs when no item was selected and the connection was never opened.
-            ' Closing an unopened connection does nothing.
-            oSQLconn.Close()
-            oSQLconn.Dispose()
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             MsgBox(ex.Message)
+        Finally
+            ' This also runs when no item was selected and the connection was never opened.
+            ' Closing an unopened connection does nothing.
+            oSQLconn.Close()
+            oSQLconn.Dispose()
         End Try
     End Sub
 

@@ -507,7 +507,8 @@ Public Class frmGeoInfo
         ' not covered when Print is pressed.
         Dim g As Graphics = Me.CreateGraphics()
         ' The bitmap is sized to the whole window, frame and title bar included, not just the
-        ' client area.
+        ' client area. The previous press's bitmap is released first.
+        If Not IsNothing(formImage) Then formImage.Dispose()
         formImage = New Bitmap(Me.Size.Width, Me.Size.Height, g)
         Dim mg As Graphics = Graphics.FromImage(formImage)
         ' Each GetHdc is paired with a ReleaseHdc below. A Graphics can't be drawn on while its
@@ -531,5 +532,7 @@ Public Class frmGeoInfo
                -borderheight, -titlepos, 13369376)
         g.ReleaseHdc(dc1)
         mg.ReleaseHdc(dc2)
+        g.Dispose()
+        mg.Dispose()
     End Sub
 End Class

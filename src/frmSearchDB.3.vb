@@ -8,6 +8,7 @@ Partial Public Class frmSearchDB
 	Inherits System.Windows.Forms.Form
     Private Sub cmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearch.Click
         Dim cs As String = GetDorletorConnectionString()
+        Dim cnnDO As New OleDbConnection(cs)
 
         Me.Cursor = Cursors.WaitCursor
 
@@ -20,7 +21,6 @@ Partial Public Class frmSearchDB
 
             Dim command As OleDbCommand
             'Build and open the table
-            Dim cnnDO As New OleDbConnection(cs)
             cnnDO.Open()
             command = New OleDbCommand(query, cnnDO)
             command.CommandType = CommandType.Text
@@ -49,8 +49,6 @@ Partial Public Class frmSearchDB
             Loop
 
             cboSeekRefID.Focus()
-            cnnDO.Close()
-            cnnDO.Dispose()
             lblRecCount.Text = lngRecCount & " records"
 
             Me.Cursor = System.Windows.Forms.Cursors.Default
@@ -59,6 +57,9 @@ Partial Public Class frmSearchDB
             ' cursor showing.
             Me.Cursor = System.Windows.Forms.Cursors.Default
             MsgBox(ex.Message)
+        Finally
+            cnnDO.Close()
+            cnnDO.Dispose()
         End Try
     End Sub
     ''' <summary>

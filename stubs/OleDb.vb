@@ -93,6 +93,10 @@ Namespace Global.System.Data.OleDb
             Return m_Reader.Read()
         End Function
 
+        Public Sub Close()
+            m_Reader.Close()
+        End Sub
+
         Default Public ReadOnly Property Item(ByVal name As String) As Object
             Get
                 Return m_Reader(name)
