@@ -138,8 +138,8 @@ Partial Public Class frmSearchDB
 
         Catch exp As Exception
             Me.Cursor = Cursors.Default
-            ' Any failure ends here with only the message shown. That includes an empty selection
-            ' or an unmatched map unit.
+            ' Any failure ends here with only the message shown. That includes an empty selection;
+            ' an unmatched map unit does not fail, it opens the detail with MapUnitFK 0.
             MsgBox(exp.Message)
 
         End Try

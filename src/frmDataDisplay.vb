@@ -372,8 +372,8 @@ Public Class frmDataDisplay
                 ' myDatatable built in Load.
                 Me.txtSubUnitModifier.Text = cboSubUnit.SelectedItem.Col2
                 ' The hidden txtSubUnitPK carries the key into every query below. If it is empty
-                ' or not a number, CLng throws and the message box is shown before any list is
-                ' cleared.
+                ' or not a number, CLng throws and the message box is shown once lsvColors is
+                ' cleared, before any other list is.
                 Me.txtSubUnitPK.Text = cboSubUnit.SelectedItem.Col3
                 'Populate the lsvColor listview
                 lsvColors.Items.Clear()
