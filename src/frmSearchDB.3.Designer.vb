@@ -1,4 +1,0 @@
-Partial Class frmSearchDB
-    Inherits System.Windows.Forms.Form
-
-End Class
