@@ -6,22 +6,22 @@
 Public Class frmDataDisplay
 
     Private m_MapUnitFK As Long
-    Private m_MapUnitPK As Long
+    Private m_MapSubUnitPK As Long
     Private m_ReferenceIDcode As String
     Private m_MapUnitLabel As String
     Private m_MapUnitName As String
-    Private m_MapSubUnitLabel As String
+    Private m_MapSubUnitModifier As String
     Private m_MapSubUnitName As String
 
     ''' <summary>
-    ''' This property is stored in m_MapUnitPK, and nothing shown on this form reads it.
+    ''' Nothing shown on this form reads this property.
     ''' </summary>
     Public Property MapSubUnitPK() As Long
         Get
-            Return m_MapUnitPK
+            Return m_MapSubUnitPK
         End Get
         Set(ByVal value As Long)
-            m_MapUnitPK = value
+            m_MapSubUnitPK = value
         End Set
     End Property
 
@@ -45,10 +45,10 @@ Public Class frmDataDisplay
 
     Public Property MapSubUnitModifier() As String
         Get
-            Return m_MapSubUnitLabel
+            Return m_MapSubUnitModifier
         End Get
         Set(ByVal Value As String)
-            m_MapSubUnitLabel = Value
+            m_MapSubUnitModifier = Value
         End Set
     End Property
 
@@ -317,7 +317,7 @@ Public Class frmDataDisplay
             ' nothing but close its unopened connection.
             cboSubUnit.SelectedIndex = -1
             cboSubUnit.Items.Clear()
-            cboSubUnit.LoadingType = 1
+            cboSubUnit.LoadingType = MTGCComboBox.CaricamentoCombo.ComboPieno
             'Setting the souce of the data
             cboSubUnit.SourceDataString = New String() {"MapSubunitName", "MapSubunitModifier", "MapSubUnitPK"}
             cboSubUnit.SourceDataTable = myDatatable
