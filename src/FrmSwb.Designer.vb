@@ -25,7 +25,7 @@ Partial Class frmSwb
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmSwb))
         Me.cmdViewG = New System.Windows.Forms.Button
         Me.cmdSearchG = New System.Windows.Forms.Button
-        Me.cboExit = New System.Windows.Forms.Button
+        Me.cmdExit = New System.Windows.Forms.Button
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -56,18 +56,18 @@ Partial Class frmSwb
         Me.cmdSearchG.Text = "&Search Geological Info"
         Me.cmdSearchG.UseVisualStyleBackColor = False
         '
-        'cboExit
+        'cmdExit
         '
-        Me.cboExit.BackColor = System.Drawing.Color.PowderBlue
-        Me.cboExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cboExit.Image = CType(resources.GetObject("cboExit.Image"), System.Drawing.Image)
-        Me.cboExit.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.cboExit.Location = New System.Drawing.Point(171, 154)
-        Me.cboExit.Name = "cboExit"
-        Me.cboExit.Size = New System.Drawing.Size(181, 23)
-        Me.cboExit.TabIndex = 2
-        Me.cboExit.Text = "E&xit Application"
-        Me.cboExit.UseVisualStyleBackColor = False
+        Me.cmdExit.BackColor = System.Drawing.Color.PowderBlue
+        Me.cmdExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdExit.Image = CType(resources.GetObject("cmdExit.Image"), System.Drawing.Image)
+        Me.cmdExit.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.cmdExit.Location = New System.Drawing.Point(171, 154)
+        Me.cmdExit.Name = "cmdExit"
+        Me.cmdExit.Size = New System.Drawing.Size(181, 23)
+        Me.cmdExit.TabIndex = 2
+        Me.cmdExit.Text = "E&xit Application"
+        Me.cmdExit.UseVisualStyleBackColor = False
         '
         'PictureBox1
         '
@@ -86,7 +86,7 @@ Partial Class frmSwb
         Me.ClientSize = New System.Drawing.Size(373, 276)
         Me.ControlBox = False
         Me.Controls.Add(Me.PictureBox1)
-        Me.Controls.Add(Me.cboExit)
+        Me.Controls.Add(Me.cmdExit)
         Me.Controls.Add(Me.cmdSearchG)
         Me.Controls.Add(Me.cmdViewG)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
@@ -102,6 +102,6 @@ Partial Class frmSwb
     End Sub
     Friend WithEvents cmdViewG As System.Windows.Forms.Button
     Friend WithEvents cmdSearchG As System.Windows.Forms.Button
-    Friend WithEvents cboExit As System.Windows.Forms.Button
+    Friend WithEvents cmdExit As System.Windows.Forms.Button
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
 End Class

@@ -35,8 +35,8 @@ Public Class frmSwb
     End Sub
 
     '==========================================================
-    Private Sub cboExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-    Handles cboExit.Click
+    Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Handles cmdExit.Click
         'purpose:   exit program
         '           parameters:
         '           sender - button or key press that initiated the event

@@ -35,7 +35,7 @@ Public Class StartTests
         Dim main As Form = Start()
         Dim closed As Boolean
         AddHandler main.FormClosed, Sub() closed = True
-        Child(Of frmSwb)(main).cboExit.PerformClick()
+        Child(Of frmSwb)(main).cmdExit.PerformClick()
         Assert.True(closed)
         Assert.True(main.IsDisposed)
     End Sub
