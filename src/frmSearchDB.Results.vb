@@ -211,28 +211,28 @@ Partial Public Class frmSearchDB
             ' and MapUnitName at 8, so this order is fixed.
             While reader.Read()
                 'waits to execute the following function until a record is read
-                TestViewItem = New ListViewItem(CStr(reader.Item _
-                    ("Reference ID code").ToString))
+                TestViewItem = New ListViewItem(reader.Item _
+                    ("Reference ID code").ToString)
                 ' The column names, spaces included, must match the names produced by
                 ' BuildSearchSQL, or reader.Item throws and the Catch shows the message. ToString
                 ' turns a DBNull field into an empty string, so null columns appear as blank
                 ' cells.
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("First author").ToString))
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("Publication title").ToString))
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("Hectant").ToString))
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("Publication date").ToString))
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("MapUnitLabel").ToString))
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("MapSubunitName").ToString))
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("MapSubunitModifier").ToString))
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("MapUnitName").ToString))
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("First author").ToString)
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("Publication title").ToString)
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("Hectant").ToString)
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("Publication date").ToString)
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("MapUnitLabel").ToString)
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("MapSubunitName").ToString)
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("MapSubunitModifier").ToString)
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("MapUnitName").ToString)
                 Me.lsvResults.Items.Add(TestViewItem)
                 ' rectotal counts the rows added, e.g. 12 rows read give "12 records". With no
                 ' rows the loop never runs and the label reads "0 records".
@@ -301,24 +301,24 @@ Partial Public Class frmSearchDB
             ' double-click.
             While reader.Read()
                 'waits to execute the following function until a record is read
-                TestViewItem = New ListViewItem(CStr(reader.Item _
-                    ("Reference ID code").ToString))
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("First author").ToString))
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("Publication title").ToString))
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("Hectant").ToString))
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("Publication date").ToString))
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("MapUnitLabel").ToString))
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("MapSubunitName").ToString))
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("MapSubunitModifier").ToString))
-                TestViewItem.SubItems.Add(CStr(reader.Item _
-                    ("MapUnitName").ToString))
+                TestViewItem = New ListViewItem(reader.Item _
+                    ("Reference ID code").ToString)
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("First author").ToString)
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("Publication title").ToString)
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("Hectant").ToString)
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("Publication date").ToString)
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("MapUnitLabel").ToString)
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("MapSubunitName").ToString)
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("MapSubunitModifier").ToString)
+                TestViewItem.SubItems.Add(reader.Item _
+                    ("MapUnitName").ToString)
 
                 Me.lsvResults.Items.Add(TestViewItem)
                 rectotal += 1
